@@ -1,0 +1,87 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+Imports _100_Mexicanos.My
+
+''' <summary>
+''' Runs every test step on one UI thread, as the program does, and closes message boxes as a user
+''' would, by clicking their button.
+''' </summary>
+Friend Module Ui
+    Private ReadOnly Trabajos As New BlockingCollection(Of Action)
+    Private ReadOnly Hilo As Thread = Arrancar()
+    Friend Mensajes As New List(Of String)
+    Private Cerrador As Windows.Forms.Timer
+
+    Private Function Arrancar() As Thread
+        Dim t As New Thread(Sub()
+                                For Each trabajo In Trabajos.GetConsumingEnumerable()
+                                    trabajo()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    Friend Sub Run(paso As Action)
+        Dim fallo As Exception = Nothing
+        Dim listo As New ManualResetEventSlim()
+        Trabajos.Add(Sub()
+                         Try
+                             If Cerrador Is Nothing Then
+                                 Cerrador = New Windows.Forms.Timer With {.Interval = 50}
+                                 AddHandler Cerrador.Tick, AddressOf Cerrar_Mensajes
+                                 Cerrador.Start()
+                             End If
+                             paso()
+                         Catch ex As Exception
+                             fallo = ex
+                         Finally
+                             listo.Set()
+                         End Try
+                     End Sub)
+        listo.Wait()
+        If fallo IsNot Nothing Then Throw New Exception(fallo.ToString(), fallo)
+    End Sub
+
+    ' Clicks the button of each open message box and keeps its text.
+    Private Sub Cerrar_Mensajes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Mensajes.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.Controls.OfType(Of Button)().First().PerformClick()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Fires one tick of a form's timer, as its interval elapsing would.</summary>
+    Friend Sub Tick(t As Windows.Forms.Timer)
+        GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the message loop run until the condition holds or the time is up.</summary>
+    Friend Function Hasta(condicion As Func(Of Boolean), Optional ms As Integer = 5000) As Boolean
+        Dim fin = Date.Now.AddMilliseconds(ms)
+        Do Until condicion() OrElse Date.Now > fin
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+        Return condicion()
+    End Function
+
+    ''' <summary>
+    ''' Closes what is open, then opens the board and, through its "+" button, the panel, whose
+    ''' trial greeting is closed by its button.
+    ''' </summary>
+    Friend Sub Abrir()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        MyProject.Forms.Form1.Show()
+        Mensajes.Clear()
+        MyProject.Forms.Form1.Btn_Plus.PerformClick()
+        Hasta(Function() MyProject.Forms.Form4.Visible)
+    End Sub
+End Module
