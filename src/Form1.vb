@@ -59,13 +59,13 @@ Public Class Form1
     ''' <summary>
     ''' Both scores are copied so the second display stays in step whichever box changed.
     ''' </summary>
-    Private Sub Box_Left_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Box_Left_TextChanged(sender As Object, e As EventArgs) Handles Box_Left.TextChanged
         Form3.Box_Puntaje_Rojo.Text = Box_Left.Text
         Form3.Box_Puntaje_Azul.Text = Box_Right.Text
 
     End Sub
 
-    Private Sub Box_Right_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Box_Right_TextChanged(sender As Object, e As EventArgs) Handles Box_Right.TextChanged
         Form3.Box_Puntaje_Rojo.Text = Box_Left.Text
         Form3.Box_Puntaje_Azul.Text = Box_Right.Text
 

@@ -118,7 +118,6 @@ Partial Class Form2
         Me.Box_Numero.Name = "Box_Numero"
         Me.Box_Numero.Size = New System.Drawing.Size(70, 20)
         Me.Box_Numero.TabIndex = 7
-        Me.Box_Numero.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'Label_Ptos
         '

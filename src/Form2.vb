@@ -23,8 +23,10 @@ Public Class Form2
         Mostrar()
     End Sub
 
-    ' Keeps what was typed for the question being left, then shows the one chosen.
+    ' Keeps what was typed for the question being left, then shows the one chosen. The designer's
+    ' Minimum of 1 changes the value before the boxes are on the form, which is skipped.
     Private Sub Box_Numero_ValueChanged(sender As Object, e As EventArgs) Handles Box_Numero.ValueChanged
+        If Not IsHandleCreated Then Exit Sub
         Guardar_Pregunta()
         Numero = Box_Numero.Value
         Mostrar()

@@ -13,10 +13,20 @@ Friend Module Ui
     Friend Mensajes As New List(Of String)
     Private Cerrador As Windows.Forms.Timer
 
+    ' Set by a test that ends the program: its thread's message queue has quit, so the next steps
+    ' run on a new UI thread.
+    Friend HiloTerminado As Boolean
+
     Private Function Arrancar() As Thread
         Dim t As New Thread(Sub()
                                 For Each trabajo In Trabajos.GetConsumingEnumerable()
                                     trabajo()
+                                    If HiloTerminado Then
+                                        HiloTerminado = False
+                                        Cerrador = Nothing
+                                        Arrancar()
+                                        Exit For
+                                    End If
                                 Next
                             End Sub)
         t.IsBackground = True
@@ -43,7 +53,7 @@ Friend Module Ui
                          End Try
                      End Sub)
         listo.Wait()
-        If fallo IsNot Nothing Then Throw New Exception(fallo.ToString(), fallo)
+        If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
     End Sub
 
     ' Clicks the button of each open message box and keeps its text.
@@ -83,5 +93,29 @@ Friend Module Ui
         Mensajes.Clear()
         MyProject.Forms.Form1.Btn_Plus.PerformClick()
         Hasta(Function() MyProject.Forms.Form4.Visible)
+        If PrimerSaludo Is Nothing Then
+            PrimerSaludo = Mensajes(0)
+            PrimeraCaducidad = MySettings.Default.fechaCaducidad
+        End If
     End Sub
+
+    ' The greeting and the expiry of the run's first opening of the panel.
+    Friend PrimerSaludo As String
+    Friend PrimeraCaducidad As Date
+    Friend ReadOnly Inicio As Date = Date.Now
+
+    ''' <summary>Stores 20 questions, P1 to P20, whose answers N.1 to N.5 give 40, 25, 15, 12 and 8.</summary>
+    Friend Sub Llenar()
+        For n As Integer = 1 To 20
+            MySettings.Default("Pregunta" & n) = "P" & n
+            For r As Integer = 1 To 5
+                MySettings.Default("Pregunta" & n & "_Rta" & r) = "R" & n & "." & r
+                MySettings.Default("Pregunta" & n & "_Rta" & r & "_Ptos") = {40, 25, 15, 12, 8}(r - 1)
+            Next
+        Next
+    End Sub
+
+    Friend Function Abierto(Of T As Form)() As Boolean
+        Return Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)
+    End Function
 End Module
