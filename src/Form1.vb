@@ -71,6 +71,13 @@ Public Class Form1
 
     End Sub
 
+    ' Mono stacks a control that is shown again above all its siblings, which hid the totals behind
+    ' the green lights; the totals are put back in front.
+    Private Sub Foco_Verde_VisibleChanged(sender As Object, e As EventArgs) Handles Foco_Verde_Izquierda.VisibleChanged, Foco_Verde_Derecha.VisibleChanged
+        Box_Left.BringToFront()
+        Box_Right.BringToFront()
+    End Sub
+
 #Region "Timers_Win"
     ''' <summary>
     ''' Ends the Completado, Campana, Termina sound chain by stopping all three timers.

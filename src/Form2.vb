@@ -23,7 +23,8 @@ Public Class Form2
         Mostrar()
     End Sub
 
-    ' Keeps what was typed for the question being left, then shows the one chosen. The designer's
+    ' Keeps what was typed for the question being left (the points go by their boxes' text, which
+    ' Mono does not commit to Value until they lose focus), then shows the one chosen. The designer's
     ' Minimum of 1 changes the value before the boxes are on the form, which is skipped.
     Private Sub Box_Numero_ValueChanged(sender As Object, e As EventArgs) Handles Box_Numero.ValueChanged
         If Not IsHandleCreated Then Exit Sub
@@ -36,7 +37,7 @@ Public Class Form2
         Box_Pregunta.Text = Preguntas(Numero)
         For r As Integer = 1 To 5
             Controls("Box_Rta" & r).Text = Rtas(Numero, r)
-            CType(Controls("Box_Rta" & r & "_Ptos"), NumericUpDown).Value = Ptos(Numero, r)
+            Controls("Box_Rta" & r & "_Ptos").Text = Ptos(Numero, r)
         Next
     End Sub
 
@@ -44,7 +45,7 @@ Public Class Form2
         Preguntas(Numero) = Box_Pregunta.Text
         For r As Integer = 1 To 5
             Rtas(Numero, r) = Controls("Box_Rta" & r).Text
-            Ptos(Numero, r) = CType(Controls("Box_Rta" & r & "_Ptos"), NumericUpDown).Value
+            Ptos(Numero, r) = Val(Controls("Box_Rta" & r & "_Ptos").Text)
         Next
     End Sub
 

@@ -117,6 +117,13 @@ Public Class PanelTests
                 Assert.Equal({"40", "0"}, {Board.Box_Right.Text, Board.Box_Head.Text})
                 Assert.False(Panel.Btn_Left.Enabled Or Panel.Btn_Right.Enabled)
                 Assert.Equal(40, MySettings.Default.Total_Right)
+                ' The total stays in front of the green light that the award turns on.
+                Hasta(Function() False, 300)
+                Dim pantalla As New Bitmap(1, 1)
+                Using g = Graphics.FromImage(pantalla)
+                    g.CopyFromScreen(Board.Box_Right.PointToScreen(New Point(3, 3)), Point.Empty, pantalla.Size)
+                End Using
+                Assert.Equal(Board.BackColor.ToArgb(), pantalla.GetPixel(0, 0).ToArgb())
             End Sub)
     End Sub
 

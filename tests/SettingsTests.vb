@@ -17,14 +17,14 @@ Public Class SettingsTests
                 f.Box_Equipo2_Name.Text = "Azules"
                 f.Box_Pregunta.Text = "¿Fruta roja?"
                 f.Box_Rta1.Text = "Manzana"
-                f.Box_Rta1_Ptos.Value = 33
+                f.Box_Rta1_Ptos.Text = "33"
                 f.Box_Numero.Value = 2
                 Assert.Equal(MySettings.Default.Pregunta2_Rta1, f.Box_Rta1.Text)
                 f.Box_Pregunta.Text = "¿Animal de granja?"
                 f.Box_Rta1.Text = "Vaca"
                 f.Box_Rta1_Ptos.Value = 50
                 f.Box_Rta5.Text = "Pato"
-                f.Box_Rta5_Ptos.Value = 5
+                f.Box_Rta5_Ptos.Text = "5"
                 f.Box_Numero.Value = 1
                 Assert.Equal({"¿Fruta roja?", "Manzana", "33"}, {f.Box_Pregunta.Text, f.Box_Rta1.Text, CStr(f.Box_Rta1_Ptos.Value)})
                 f.Btn_Guardar.PerformClick()
