@@ -59,6 +59,9 @@ Public Class SideTests
     Public Sub About_shows_the_expiry_and_refuses_wrong_or_empty_serials()
         Run(Sub()
                 Abrir()
+                ' As after a restart, the settings are read back from what was saved.
+                MySettings.Default.Save()
+                MySettings.Default.Reload()
                 Panel.Btn_Plus.PerformClick()
                 Dim f = MyProject.Forms.Form5
                 Assert.True(f.Visible)
