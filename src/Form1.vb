@@ -78,6 +78,11 @@ Public Class Form1
         Box_Right.BringToFront()
     End Sub
 
+    ' The same stacking hid the win cover and the strike marks behind the revealed answers.
+    Private Sub Tapa_Win_VisibleChanged(sender As Object, e As EventArgs) Handles Tapa_Win.VisibleChanged, Img_Tache1.VisibleChanged, Img_Tache2.VisibleChanged, Img_Tache3.VisibleChanged
+        If sender.Visible Then sender.BringToFront()
+    End Sub
+
 #Region "Timers_Win"
     ''' <summary>
     ''' Ends the Completado, Campana, Termina sound chain by stopping all three timers.

@@ -184,6 +184,13 @@ Public Class PanelTests
                 Assert.False(Panel.Timer_Completado.Enabled)
                 Tick(Panel.Timer_Win)
                 Assert.True(Board.Tapa_Win.Visible)
+                ' The cover is seen in front of the revealed answers.
+                Hasta(Function() False, 300)
+                Dim pantalla As New Bitmap(1, 1)
+                Using g = Graphics.FromImage(pantalla)
+                    g.CopyFromScreen(Board.Tapa_Win.PointToScreen(New Point(260, 171)), Point.Empty, pantalla.Size)
+                End Using
+                Assert.Equal(CType(Board.Tapa_Win.BackgroundImage, Bitmap).GetPixel(24, 24).ToArgb(), pantalla.GetPixel(0, 0).ToArgb())
                 Tick(Panel.Timer_Win_Off)
                 Assert.False(Board.Tapa_Win.Visible)
             End Sub)
