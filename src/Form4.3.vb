@@ -115,7 +115,7 @@ Partial Public Class Form4   'Ronda_1
                 Form1.Box_Opc4_Value.Text = ""
                 Form1.Box_Opc5_Value.Text = ""
 
-                Btn_Back.Enabled = True
+                Btn_Back.Enabled = False
                 My.Settings.Total_Errores = 0
                 ' Background mode returns at once, so the round timer starts while the music is
                 ' still playing.

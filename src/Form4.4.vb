@@ -204,10 +204,11 @@ Partial Public Class Form4
         End If
 
 
-        ' In steal mode, once points have already been given out this round, the board pot is
-        ' cleared. The pay-out checks below then see zero.
+        ' In steal mode, once points have already been given out this round, the pot is cleared
+        ' on the board and in the settings. The pay-out checks below then see zero.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
             Form1.Box_Head.Text = "0"
+            My.Settings.Total_Head = 0
 
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background)
 

@@ -176,9 +176,10 @@ Partial Public Class Form4
         Else
         End If
         ' After a team has already been given points during a steal, revealing only plays the miss
-        ' sound and blanks the pot on the board. Total_Head still keeps the sum saved above.
+        ' sound and blanks the pot on the board and in Total_Head.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
             Form1.Box_Head.Text = "0"
+            My.Settings.Total_Head = 0
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background) 'Arranca la cancion
         Else
             ' Outside a finished steal, the operator can still award the pot by hand with the team

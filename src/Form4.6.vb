@@ -173,9 +173,10 @@ Partial Public Class Form4
         End If
 
         ' After points have been assigned in a steal round, the board pot is shown as 0 and the
-        ' fail sound plays. The saved Total_Head still keeps the sum computed above.
+        ' fail sound plays. The saved Total_Head is cleared with it.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
             Form1.Box_Head.Text = "0"
+            My.Settings.Total_Head = 0
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background)
         Else
             ' Btn_Left and Btn_Right are re-enabled only when no steal award has happened yet.

@@ -175,10 +175,10 @@ AudioPlayMode.Background)
         End If
         ' Puntos Asignados: bandera; se inicio un robo, no funciono y se hacen las respuestas de cada jugador 
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
-            ' Only the pot display is cleared here; the Total_Head setting keeps the sum saved
-            ' just above. Both conditions must hold: at least one pot already awarded and Robo
-            ' equal to 2.
+            ' The pot display and the Total_Head setting are cleared here. Both conditions must
+            ' hold: at least one pot already awarded and Robo equal to 2.
             Form1.Box_Head.Text = "0"
+            My.Settings.Total_Head = 0
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa,
     AudioPlayMode.Background)
         Else

@@ -164,9 +164,10 @@ Partial Public Class Form4
         '-------------------------
         'Control del robo de puntos
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
-            ' When points were already given out in mode 2, only the board box is cleared. The
-            ' Val(...) <> 0 checks below then fail, so the pot is not paid out again.
+            ' When points were already given out in mode 2, the board box and Total_Head are
+            ' cleared. The Val(...) <> 0 checks below then fail, so the pot is not paid out again.
             Form1.Box_Head.Text = "0"
+            My.Settings.Total_Head = 0
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, Microsoft.VisualBasic.AudioPlayMode.Background)
         Else
             ' Without a finished steal, the host can again give control to either side.

@@ -114,9 +114,8 @@ Public Class Form_Reset
             Form1.Box_Opc3_Value.Text = ""
             Form1.Box_Opc4_Value.Text = ""
             Form1.Box_Opc5_Value.Text = ""
-            ' This runs after the disable at 169, so Back ends enabled when the first question is
-            ' shown.
-            Form4.Btn_Back.Enabled = True
+            ' Question 1 has no predecessor, so Back stays off.
+            Form4.Btn_Back.Enabled = False
             My.Settings.Total_Errores = 0
             ' Background mode returns right away, so the round timer starts while the jingle is
             ' still playing.
