@@ -31,7 +31,7 @@ Partial Public Class Form4
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta1_Rta3_Ptos
             ' Val reads only the leading number and gives 0 for text that is not numeric. For
             ' example, a pot of "45" plus "20" points gives 65.
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta1_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta1_Rta3_Ptos)
             ' The new pot is saved to settings before the board box is rewritten, so the box
             ' always shows the stored total.
             My.Settings.Total_Head = Suma
@@ -40,133 +40,133 @@ Partial Public Class Form4
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta2 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta2_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta2_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta2_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta2_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta3 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta3_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta3_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta3_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta3_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta4 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta4_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta4_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta4_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta4_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta5 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta5_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta5_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta5_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta5_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta6 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta6_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta6_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta6_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta6_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta7 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta7_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta7_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta7_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta7_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta8 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta8_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta8_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta8_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta8_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta9 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta9_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta9_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta9_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta9_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta10 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta10_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta10_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta10_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta10_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta11 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta11_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta11_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta11_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta11_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta12 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta12_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta12_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta12_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta12_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta13 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta13_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta13_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta13_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta13_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta14 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta14_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta14_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta14_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta14_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta15 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta15_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta15_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta15_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta15_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta16 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta16_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta16_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta16_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta16_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta17 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta17_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta17_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta17_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta17_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta18 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta18_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta18_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta18_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta18_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta19 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta19_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta19_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta19_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta19_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head
         ElseIf Label_Pregunta.Text = My.Settings.Pregunta20 Then
             Form1.Box_Opc3.Text = My.Settings.Pregunta20_Rta3
             Form1.Box_Opc3_Value.Text = My.Settings.Pregunta20_Rta3_Ptos
-            Suma = CInt(Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta20_Rta3_Ptos))
+            Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta20_Rta3_Ptos)
             My.Settings.Total_Head = Suma
             My.Settings.Save()
             Form1.Box_Head.Text = My.Settings.Total_Head

@@ -11,14 +11,14 @@ Partial Public Class Form4
 
         ' Points are read from the pot's text, not Total_Head; Val takes only its leading number,
         ' so empty or non-numeric text adds 0.
-        My.Settings.Total_Right = CInt(My.Settings.Total_Right + Val(Form1.Box_Head.Text))
+        My.Settings.Total_Right = My.Settings.Total_Right + Val(Form1.Box_Head.Text)
         My.Settings.Save()
-        Form1.Box_Right.Text = CStr(My.Settings.Total_Right)
+        Form1.Box_Right.Text = My.Settings.Total_Right
 
         ' Must follow the add above, which reads Box_Head.Text before it is zeroed.
         My.Settings.Total_Head = 0
         My.Settings.Save()
-        Form1.Box_Head.Text = CStr(My.Settings.Total_Head)
+        Form1.Box_Head.Text = My.Settings.Total_Head
 
         My.Settings.Puntos_Asignados = My.Settings.Puntos_Asignados + 1
         My.Settings.Save()
@@ -32,13 +32,13 @@ Partial Public Class Form4
         Btn_Right.Enabled = False
         Btn_Left.Enabled = False
 
-        My.Settings.Total_Left = CInt(My.Settings.Total_Left + Val(Form1.Box_Head.Text))
+        My.Settings.Total_Left = My.Settings.Total_Left + Val(Form1.Box_Head.Text)
         My.Settings.Save()
-        Form1.Box_Left.Text = CStr(My.Settings.Total_Left)
+        Form1.Box_Left.Text = My.Settings.Total_Left
 
         My.Settings.Total_Head = 0
         My.Settings.Save()
-        Form1.Box_Head.Text = CStr(My.Settings.Total_Head)
+        Form1.Box_Head.Text = My.Settings.Total_Head
 
         My.Settings.Puntos_Asignados = My.Settings.Puntos_Asignados + 1
         My.Settings.Save()
