@@ -51,7 +51,7 @@ Partial Public Class Form4
     Dim Suma As Integer
 
     ''' <summary>
-    ''' Every WithEvents control and timer below is Nothing until InitializeComponent assigns it, so
+    ''' Every WithEvents control and timer above is Nothing until InitializeComponent assigns it, so
     ''' no handler can use them before that call.
     ''' </summary>
     Public Sub New()

@@ -46,7 +46,7 @@ Public Class Form_Reset
         Form4.Btn_Error1.Enabled = False
         Form1.Foco_Verde_Izquierda.Visible = False
         Form1.Foco_Verde_Derecha.Visible = False
-        ' Both lights are enabled here, before the check at 163 reads them.
+        ' Both lights are enabled here, before the check below reads them.
         Form4.Light_Left.Enabled = True
         Form4.Light_Right.Enabled = True
         ' All three totals go to zero and are saved. The Box_Left and Box_Right text is set to
@@ -58,7 +58,7 @@ Public Class Form_Reset
         Form1.Box_Left.Text = 0
         Form1.Box_Right.Text = 0
         My.Settings.Save()
-        ' The green lights were hidden at 135-136, so this check reads False and the five answer
+        ' The green lights were hidden above, so this check reads False and the five answer
         ' buttons end disabled.
         If Form1.Foco_Verde_Izquierda.Visible = True Or Form1.Foco_Verde_Derecha.Visible = True Then
             Form4.Btn_Answer1.Enabled = True
@@ -73,15 +73,15 @@ Public Class Form_Reset
             Form4.Btn_Answer4.Enabled = False
             Form4.Btn_Answer5.Enabled = False
         End If
-        ' Total_Head was zeroed at 139, so the box reads "0" and the check below disables the Left
+        ' Total_Head was zeroed above, so the box reads "0" and the check below disables the Left
         ' and Right buttons.
         Form1.Box_Head.Text = My.Settings.Total_Head
         If Form1.Box_Head.Text = "0" Then
             Form4.Btn_Right.Enabled = False
             Form4.Btn_Left.Enabled = False
         End If
-        ' Comparing a Boolean to 0 is True only when it is False. Both lights were enabled at
-        ' 137-138, so Btn_Error1 ends disabled.
+        ' Comparing a Boolean to 0 is True only when it is False. Both lights were enabled
+        ' above, so Btn_Error1 ends disabled.
         If Form4.Light_Left.Enabled = 0 Or Form4.Light_Right.Enabled = 0 Then
             Form4.Btn_Error1.Enabled = True
         Else
