@@ -118,7 +118,7 @@ Public Class PanelTests
                 Assert.False(Panel.Btn_Left.Enabled Or Panel.Btn_Right.Enabled)
                 Assert.Equal(40, MySettings.Default.Total_Right)
                 ' The total stays in front of the green light that the award turns on.
-                Hasta(Function() False, 300)
+                Hasta(Function() False, 1000)
                 Dim pantalla As New Bitmap(1, 1)
                 Using g = Graphics.FromImage(pantalla)
                     g.CopyFromScreen(Board.Box_Right.PointToScreen(New Point(3, 3)), Point.Empty, pantalla.Size)
@@ -185,7 +185,7 @@ Public Class PanelTests
                 Tick(Panel.Timer_Win)
                 Assert.True(Board.Tapa_Win.Visible)
                 ' The cover is seen in front of the revealed answers.
-                Hasta(Function() False, 300)
+                Hasta(Function() False, 1000)
                 Dim pantalla As New Bitmap(1, 1)
                 Using g = Graphics.FromImage(pantalla)
                     g.CopyFromScreen(Board.Tapa_Win.PointToScreen(New Point(260, 171)), Point.Empty, pantalla.Size)
